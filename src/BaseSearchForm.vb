@@ -8,7 +8,7 @@ Public Class BaseSearchForm
     'shareable constants
     Protected Const PROD As String = "Products"
     Protected Const SUPP As String = "Suppliers"
-    Protected Const CONN As String = "user id=sa; password=""; initial catalog=NorthwindSQL; server=dbserver.example"
+    Protected Const CONN As String = "integrated security=SSPI; initial catalog=NorthwindSQL; server=dbserver.example"
 
     'delegate which defines how the where clause will be built
     Public Delegate Function WhereClauseDelegate(ByVal strFieldName As String, ByVal strMatchCriteria As String, ByVal strFilterCriteria As String, _

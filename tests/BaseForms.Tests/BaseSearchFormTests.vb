@@ -11,6 +11,8 @@ Public Class TestSearchForm
         End Set
     End Property
 
+    Public Shared ReadOnly Property Connection As String = CONN
+
     'find a control by name, inside the group box too
     Public Function FindControl(ByVal strName As String) As Control
         Return Controls.Find(strName, True)(0)
@@ -95,6 +97,14 @@ Public Class BaseSearchFormTests
                                    "SupplierID|Greather then|5|True|+ProductName|True"}, lstCalls)
         Assert.Equal("+ProductName+SupplierID", strWhereCriteria)
         Assert.True(blnPriorWhere)
+    End Sub
+
+    <Fact>
+    Public Sub ConnParsesAndCarriesNoAccountOrPassword()
+        Dim bldConn As New SqlConnectionStringBuilder(TestSearchForm.Connection)
+        Assert.True(bldConn.IntegratedSecurity)
+        Assert.Equal("", bldConn.UserID)
+        Assert.Equal("", bldConn.Password)
     End Sub
 
 End Class
